@@ -1,0 +1,95 @@
+Imports System.ComponentModel
+''' <summary>
+''' Strongly typed wrapper for the embedded A4 attendance sheet. Its seven section properties map to
+''' positions 0 to 6 in ReportDefinition.Sections.
+''' </summary>
+Public Class SEC003_PautaFrequencia_A4
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            ' The layout is found by this name, so it must equal the embedded .rpt file name. The
+            ' setter ignores assignments.
+            Return "SEC003_PautaFrequencia_A4.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set(ByVal value As Boolean)
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            ' This is the namespace prefix plus ResourceName. Rename both together if the
+            ' namespace or file changes.
+            Return "EnsinoBasico.SEC003_PautaFrequencia_A4.rpt"
+        End Get
+        Set(ByVal value As String)
+            ' Do nothing
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Hidden from the property grid and from designer-generated code, so section objects are never
+    ''' serialized.
+    ''' </summary>
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property ReportHeaderSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(0)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property PageHeaderSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(1)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property DetailSection3() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            ' Indices follow the stored section order, not the numbers in the names. The detail
+            ' sections run 3, 2, 4 at indices 2, 3 and 4. Adding or removing a section shifts all
+            ' later indices.
+            Return ReportDefinition.Sections(2)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property DetailSection2() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(3)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property DetailSection4() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(4)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property ReportFooterSection2() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(5)
+        End Get
+    End Property
+
+    <Browsable(False), DesignerSerializationVisibilityAttribute(DesignerSerializationVisibility.Hidden)> _
+    Public ReadOnly Property PageFooterSection1() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return ReportDefinition.Sections(6)
+        End Get
+    End Property
+End Class
