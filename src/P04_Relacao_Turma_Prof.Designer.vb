@@ -48,6 +48,37 @@ Public Class CachedP04g_Relacao_Turma_Prof
 
 End Class
 
+Public Class P04g_Relacao_Turma_Prof
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "P04g_Relacao_Turma_Prof.rpt"
+        End Get
+        Set
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "EnsinoBasico.P04g_Relacao_Turma_Prof.rpt"
+        End Get
+        Set
+            ' Do nothing
+        End Set
+    End Property
+End Class
+
 Public Class P04h_Relacao_Turma_Prof
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 

@@ -52,3 +52,37 @@ Public Class CachedSEC002_Diploma_PlanoProprio_2022
     End Property
 
 End Class
+
+Public Class SEC002_Diploma_PlanoProprio_2022
+    Inherits ReportClass
+
+    Public Sub New()
+    End Sub
+
+    Public Overrides Property ResourceName() As String
+        Get
+            Return "SEC002_Diploma_PlanoProprio_2022.rpt"
+        End Get
+        Set
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property NewGenerator() As Boolean
+        Get
+            Return True
+        End Get
+        Set
+            ' Do nothing
+        End Set
+    End Property
+
+    Public Overrides Property FullResourceName() As String
+        Get
+            Return "EnsinoBasico.SEC002_Diploma_PlanoProprio_2022.rpt"
+        End Get
+        Set
+            ' Do nothing
+        End Set
+    End Property
+End Class
