@@ -43,8 +43,8 @@ Namespace CrystalReports.Engine
         Public ReadOnly Property Sections As Sections
 
         Friend Sub New(layout As String)
-            Dim names = layout.Split({vbCrLf, vbLf}, StringSplitOptions.None).Select(Function(line) line.Trim())
-            Sections = New Sections(names.Where(Function(name) name <> "").Select(Function(name) New Section(name)).ToList())
+            Dim names = layout.Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries Or StringSplitOptions.TrimEntries)
+            Sections = New Sections(names.Select(Function(name) New Section(name)).ToList())
         End Sub
     End Class
 
