@@ -1,5 +1,5 @@
 ' Does a report server's part: for each report name on the command line, asks its Cached companion for
-' the report and prints the sections that the report's properties reach.
+' the report, prints the sections that the report's properties reach, then disposes it as its owner.
 Module Program
 
     Sub Main(args As String())
@@ -22,6 +22,7 @@ Module Program
             For Each sectionProperty In report.GetType().GetProperties().Where(Function(p) p.PropertyType Is GetType(Section))
                 Console.WriteLine($"  {sectionProperty.Name} -> {CType(sectionProperty.GetValue(report), Section).Name}")
             Next
+            report.Dispose()
         Next
     End Sub
 
