@@ -49,8 +49,6 @@ Public Class CachedA01_PautaProposta
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' The request is never read, so the key is always Nothing.
-        Dim key As String = Nothing
-        
-        Return key
+        Return Nothing
     End Function
 End Class

@@ -52,8 +52,6 @@ Public Class CachedA02_RelacaoAulasPrevistasDadas
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
         ' The request is never read, so the key is always Nothing for every caller.
-        Dim key As String = Nothing
-        
-        Return key
+        Return Nothing
     End Function
 End Class

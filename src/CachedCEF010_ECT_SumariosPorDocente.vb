@@ -52,7 +52,6 @@ Public Class CachedCEF010_ECT_SumariosPorDocente
 	''' Always returns Nothing and never reads request.
 	''' </summary>
 	Public Overridable Function GetCustomizedCacheKey(request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-		Dim key As String = Nothing
-		Return key
+		Return Nothing
 	End Function
 End Class

@@ -54,7 +54,6 @@ Public Class CachedP014_Pauta_Avaliacao_Periodica_Averb
     ''' Returning Nothing supplies no customized cache key.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

@@ -30,8 +30,6 @@ Public Class CachedP078d_Registo_Individual_Percurso_Escolar
         Return rpt
     End Function
     Public Overridable Function GetCustomizedCacheKey(ByVal request As Global.CrystalDecisions.Shared.RequestContext) As String Implements Global.CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 End Class

@@ -23,10 +23,9 @@ Public Class CachedSEC001_Certidao
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         'The key will be used to cache the report object. If the method returns a null or empty string, the cached report methods and properties will be ignored 
         'and the request will be processed directly.
-        Dim key As String = Nothing
         ' This is always Nothing, so by the rule above caching is bypassed for certificates.
         ' IsCacheable and CacheTimeOut only matter if a subclass overrides this method.
-        Return key
+        Return Nothing
     End Function
 
     ' Summary:

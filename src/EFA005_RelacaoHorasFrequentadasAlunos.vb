@@ -144,8 +144,7 @@ Public Class CachedEFA005_RelacaoHorasFrequentadasAlunos
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.[ReportSource].ICachedReport.GetCustomizedCacheKey
         ' No custom key is built and the request argument is never read.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

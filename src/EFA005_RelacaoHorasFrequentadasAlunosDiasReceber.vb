@@ -144,8 +144,7 @@ Public Class CachedEFA005_RelacaoHorasFrequentadasAlunosDiasReceber
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.[ReportSource].ICachedReport.GetCustomizedCacheKey
         ' Returns Nothing, so no custom cache key is supplied and the request is not read.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

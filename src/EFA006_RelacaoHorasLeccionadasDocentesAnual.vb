@@ -152,8 +152,7 @@ Public Class CachedEFA006_RelacaoHorasLeccionadasDocentesAnual
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.[ReportSource].ICachedReport.GetCustomizedCacheKey
         ' Nothing is returned, so no custom key is supplied and the request argument goes unused.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

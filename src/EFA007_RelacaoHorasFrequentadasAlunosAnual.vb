@@ -152,8 +152,7 @@ Public Class CachedEFA007_RelacaoHorasFrequentadasAlunosAnual
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.[ReportSource].ICachedReport.GetCustomizedCacheKey
         ' No custom key is supplied and the request is never inspected.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

@@ -150,8 +150,7 @@ Public Class CachedEFA008_RelacaoDeTurma2
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.[ReportSource].ICachedReport.GetCustomizedCacheKey
         ' Returning Nothing supplies no custom key, and the request argument is unused.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

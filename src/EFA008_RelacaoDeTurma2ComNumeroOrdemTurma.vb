@@ -150,8 +150,7 @@ Public Class CachedEFA008_RelacaoDeTurma2ComNumeroOrdemTurma
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.[ReportSource].ICachedReport.GetCustomizedCacheKey
         ' No custom cache key is returned and the request is not read.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

@@ -154,7 +154,6 @@ Public Class CachedP014b_Pauta_Avaliacao
     End Function
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

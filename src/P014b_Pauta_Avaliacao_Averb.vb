@@ -157,7 +157,6 @@ Public Class CachedP014b_Pauta_Avaliacao_Averb
     ''' No customized cache key is produced; the result is always Nothing.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

@@ -165,7 +165,6 @@ Public Class CachedP014e_Pauta_Assiduidade_Periodica
     End Function
     
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

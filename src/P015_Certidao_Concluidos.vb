@@ -208,8 +208,7 @@ Public Class CachedP015_Certidao_Concluidos
 
     Public Overridable Function GetCustomizedCacheKey(request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The request is not used and no custom key is supplied.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

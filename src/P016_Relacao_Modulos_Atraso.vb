@@ -179,8 +179,7 @@ Public Class CachedP016_Relacao_Modulos_Atraso
 
     Public Overridable Function GetCustomizedCacheKey(request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
         ' The request is not used and no custom key is supplied.
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

@@ -157,7 +157,6 @@ Public Class CachedP018_Relacao_Alunos_com_Modulos_Atraso
     ''' Always Nothing, so no customized key is supplied.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 End Class

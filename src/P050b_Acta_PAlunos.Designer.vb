@@ -147,8 +147,7 @@ Public Class CachedP050b_Acta_Com_Pagina_Ass_Prof_PAlunos
     End Property
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
 End Class

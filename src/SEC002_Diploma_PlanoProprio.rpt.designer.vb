@@ -23,8 +23,7 @@ Public Class CachedSEC002_Diploma_PlanoProprio_2022
     End Function
 
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Property IsCacheable() As Boolean Implements ICachedReport.IsCacheable

@@ -117,9 +117,7 @@ Public Class CachedSEC003F_PautaFrequencia_A4_alineas
         ' the GetCustomizedCacheKey method will not be 
         ' called when the CacheReport property is false
 
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Function CreateReport() As ReportDocument Implements ICachedReport.CreateReport

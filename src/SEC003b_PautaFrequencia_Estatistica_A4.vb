@@ -124,9 +124,7 @@ Public Class CachedSEC003b_PautaFrequencia_Estatistica_A4
         ' the GetCustomizedCacheKey method will not be 
         ' called when the CacheReport property is false
 
-        Dim key As String = Nothing
-
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Function CreateReport() As ReportDocument Implements ICachedReport.CreateReport

@@ -30,8 +30,7 @@ Public Class CachedSEC004_Requerimento
     ''' The request is never read, so every request gets a Nothing key.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Property IsCacheable() As Boolean Implements ICachedReport.IsCacheable

@@ -30,8 +30,7 @@ Public Class CachedSEC005_TermosResenha
     ''' The RequestContext is ignored, and Nothing is returned for every request.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Property IsCacheable() As Boolean Implements ICachedReport.IsCacheable

@@ -30,8 +30,7 @@ Public Class CachedSEC006_Termos
     ''' No part of the request feeds the key, so it is Nothing every time.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     ''' <summary>

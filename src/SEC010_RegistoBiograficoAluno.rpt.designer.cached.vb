@@ -30,8 +30,7 @@ Public Class CachedSEC010_RegistoBiograficoAluno
     ''' Nothing is returned whatever the request holds, since its contents play no part.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Property IsCacheable() As Boolean Implements ICachedReport.IsCacheable

@@ -30,8 +30,7 @@ Public Class CachedSEC014_RelacaoAverbamentosDisciplinasTerminais
     ''' The request is unused, so the key is Nothing whatever is asked for.
     ''' </summary>
     Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements ICachedReport.GetCustomizedCacheKey
-        Dim key As String = Nothing
-        Return key
+        Return Nothing
     End Function
 
     Public Overridable Property IsCacheable() As Boolean Implements ICachedReport.IsCacheable
