@@ -3,12 +3,12 @@ Option Explicit On
 
 Imports System.ComponentModel
 
-Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
+Public Class P050b_Acta_PAlunos
     Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
 
     Public Overrides Property ResourceName() As String
         Get
-            Return "P050b_Acta_Com_Pagina_Ass_Prof_PAlunos.rpt"
+            Return "P050b_Acta_PAlunos.rpt"
         End Get
         Set
             ' Do nothing
@@ -26,7 +26,7 @@ Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
 
     Public Overrides Property FullResourceName() As String
         Get
-            Return "EnsinoBasico.P050b_Acta_Com_Pagina_Ass_Prof_PAlunos.rpt"
+            Return "EnsinoBasico.P050b_Acta_PAlunos.rpt"
         End Get
         Set
             ' Do nothing
@@ -67,7 +67,7 @@ Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
 
     <Browsable(False)> _
     <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public ReadOnly Property DetailSection1() As CrystalDecisions.CrystalReports.Engine.Section
+    Public ReadOnly Property PageHeaderSection1() As CrystalDecisions.CrystalReports.Engine.Section
         Get
             Return Me.ReportDefinition.Sections(4)
         End Get
@@ -75,7 +75,7 @@ Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
 
     <Browsable(False)> _
     <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public ReadOnly Property ReportFooterSection3() As CrystalDecisions.CrystalReports.Engine.Section
+    Public ReadOnly Property PageHeaderSection3() As CrystalDecisions.CrystalReports.Engine.Section
         Get
             Return Me.ReportDefinition.Sections(5)
         End Get
@@ -83,7 +83,7 @@ Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
 
     <Browsable(False)> _
     <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public ReadOnly Property ReportFooterSection4() As CrystalDecisions.CrystalReports.Engine.Section
+    Public ReadOnly Property DetailSection3() As CrystalDecisions.CrystalReports.Engine.Section
         Get
             Return Me.ReportDefinition.Sections(6)
         End Get
@@ -91,7 +91,7 @@ Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
 
     <Browsable(False)> _
     <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public ReadOnly Property ReportFooterSection2() As CrystalDecisions.CrystalReports.Engine.Section
+    Public ReadOnly Property ReportFooterSection1() As CrystalDecisions.CrystalReports.Engine.Section
         Get
             Return Me.ReportDefinition.Sections(7)
         End Get
@@ -99,9 +99,33 @@ Public Class P050b_Acta_Com_Pagina_Ass_Prof_PAlunos
 
     <Browsable(False)> _
     <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public ReadOnly Property PageFooterSection2() As CrystalDecisions.CrystalReports.Engine.Section
+    Public ReadOnly Property ReportFooterSection3() As CrystalDecisions.CrystalReports.Engine.Section
         Get
             Return Me.ReportDefinition.Sections(8)
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property ReportFooterSection4() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return Me.ReportDefinition.Sections(9)
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property ReportFooterSection2() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return Me.ReportDefinition.Sections(10)
+        End Get
+    End Property
+
+    <Browsable(False)> _
+    <DesignerSerializationVisibilityAttribute(System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public ReadOnly Property PageFooterSection2() As CrystalDecisions.CrystalReports.Engine.Section
+        Get
+            Return Me.ReportDefinition.Sections(11)
         End Get
     End Property
 
@@ -109,12 +133,12 @@ End Class
 
 
 <Global.System.Drawing.ToolboxBitmapAttribute(GetType(CrystalDecisions.Shared.ExportOptions), "report.bmp")>  _
-Public Class CachedP050b_Acta_Com_Pagina_Ass_Prof_PAlunos
+Public Class CachedP050b_Acta_PAlunos
     Inherits System.ComponentModel.Component
     Implements CrystalDecisions.ReportSource.ICachedReport
 
     Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
-        Dim rpt As P050b_Acta_Com_Pagina_Ass_Prof_PAlunos = New P050b_Acta_Com_Pagina_Ass_Prof_PAlunos()
+        Dim rpt As P050b_Acta_PAlunos = New P050b_Acta_PAlunos()
         rpt.Site = Me.Site
         Return rpt
     End Function
